@@ -1,0 +1,4 @@
+Partial Public Class _DNS_SDRecords
+    Inherits Global.System.Data.DataSet
+
+End Class
