@@ -5,17 +5,47 @@ Public Class CaptureTests
     <Fact>
     Public Sub StartShowsTheWindowAndWithoutBonjourWarnsAndKeepsTheButtonDisabled()
         Dialogs.WorkIn(WithBonjour:=False)
-        Dim Window As frm_CaptureDNSSDData = Nothing
-        Dim Run As New Dialogs With {.WhenDone = Sub()
-                                                    Window = Application.OpenForms.OfType(Of frm_CaptureDNSSDData).Single
-                                                    Window.Close()
-                                                End Sub}
-        Dim Seen = Run.Run(Sub() Call New DNS_SD_Capture.My.MyApplication().Run(New String() {}))
-        Assert.StartsWith("No Bonjour: Bonjour Print Services was not found", Seen.Single)
+        Dim Run As New Dialogs(AddressOf Dialogs.Accept)
+        Dim Window = Run.Start(Of frm_CaptureDNSSDData)(New DNS_SD_Capture.My.MyApplication, Sub(w) Exit Sub)
+        Assert.StartsWith("No Bonjour: Bonjour Print Services was not found", Run.Seen.Single)
         Assert.Contains("http://www.alex-sample.example", Window.txt_Footer.Text)
         Assert.Matches("^Version \d+\.\d+\.\d+\.\d+$", Window.txt_Version.Text)
         Assert.Contains("Get Records From This Machine", Window.txt_Help.Text)
         Assert.False(Window.btn_GetDNSSDRecords.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub CaptureSavesWhatDnsSdPrintedOverAnExistingFileAndExits()
+        Dim Saved = IO.Path.Combine(Dialogs.WorkIn(WithBonjour:=True, Announcements:="printers.txt"), "DNSSDOutput.txt")
+        IO.File.WriteAllText(Saved, New String("x"c, 5000))
+        Dim Run As New Dialogs
+        Dim Window = Run.Start(Of frm_CaptureDNSSDData)(New DNS_SD_Capture.My.MyApplication,
+            Sub(w)
+                Assert.True(w.btn_GetDNSSDRecords.Enabled)
+                Run.Answers.Enqueue(Dialogs.ChooseFile(Saved))
+                w.btn_GetDNSSDRecords.PerformClick()
+            End Sub)
+        Dim Text = IO.File.ReadAllText(Saved)
+        Assert.Contains(vbLf & "_ipp._tcp                                       PTR     Office\032Laser\0322._ipp._tcp", Text)
+        Assert.Contains("Lab\032Colour\032(Room\0324)._ipp._tcp          SRV     0 0 631 labhost.local.", Text)
+        Assert.DoesNotContain("xxxxx", Text)
+        Assert.Equal("Data Exported: The records have been collected and save to " & Saved & ".", Run.Seen.Last)
+        Assert.True(Window.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub CaptureOfAQuietSubnetSaysNoDataAndKeepsTheWindow()
+        Dialogs.WorkIn(WithBonjour:=True)
+        Dim Run As New Dialogs
+        Dim StillOpen As Boolean
+        Run.Start(Of frm_CaptureDNSSDData)(New DNS_SD_Capture.My.MyApplication,
+            Sub(w)
+                w.btn_GetDNSSDRecords.PerformClick()
+                StillOpen = w.Visible
+            End Sub)
+        Assert.StartsWith("No Data: There was no data found", Run.Seen.Single)
+        Assert.True(StillOpen)
+        Assert.Empty(IO.Directory.GetFiles(Environment.CurrentDirectory, "*.txt"))
     End Sub
 
 End Class

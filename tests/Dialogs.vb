@@ -4,14 +4,15 @@ Imports System.Reflection
 
 ''' <summary>
 ''' Runs what a user does in a window and answers the message boxes and dialogs that it opens,
-''' each with the next answer or else with its accept button, from a timer that ticks in their
-''' modal loops on the test's own thread. WhenDone runs once when every answer has been used and
-''' no dialog is open. Seen holds each dialog's caption and message.
+''' each with the next answer in Answers or else with its accept button, from a timer that ticks
+''' in their modal loops on the test's own thread. An answer, like WhenDone, runs after the tick,
+''' since a timer does not tick again inside its own Tick. WhenDone runs once when every answer
+''' has been used and no dialog is open. Seen holds each dialog's caption and message.
 ''' </summary>
 Friend Class Dialogs
     Public ReadOnly Seen As New List(Of String)
+    Public ReadOnly Answers As Queue(Of Action(Of Form))
     Public WhenDone As Action
-    Private ReadOnly Answers As Queue(Of Action(Of Form))
     Private ReadOnly Answered As New HashSet(Of Form)
 
     Public Sub New(ByVal ParamArray Answers() As Action(Of Form))
@@ -31,12 +32,37 @@ Friend Class Dialogs
         Return Seen
     End Function
 
+    ''' <summary>
+    ''' Starts a program as its own start does; once its window is up and the answers are used,
+    ''' hands the window to Use, then closes it if it is still open. What Use throws is thrown
+    ''' once the program has ended.
+    ''' </summary>
+    Public Function Start(Of T As Form)(ByVal App As ApplicationServices.WindowsFormsApplicationBase, ByVal Use As Action(Of T)) As T
+        Dim Window As T = Nothing
+        Dim Failure As Exception = Nothing
+        WhenDone = Sub()
+                       Window = Application.OpenForms.OfType(Of T).Single
+                       Window.BeginInvoke(Sub()
+                                              Try
+                                                  Use(Window)
+                                              Catch ex As Exception
+                                                  Failure = ex
+                                              End Try
+                                              If Not Window.IsDisposed Then Window.Close()
+                                          End Sub)
+                   End Sub
+        Run(Sub() App.Run(New String() {}))
+        If Failure IsNot Nothing Then Throw New Exception("In the window: " & Failure.Message, Failure)
+        Return Window
+    End Function
+
     Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs)
         For Each Dialog As Form In Application.OpenForms.Cast(Of Form).ToList
             If Dialog.Modal AndAlso Answered.Add(Dialog) Then
                 Dim Message = Dialog.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Seen.Add(Dialog.Text & If(Message Is Nothing, "", ": " & Message.GetValue(Dialog)))
-                If Answers.Count > 0 Then Answers.Dequeue()(Dialog) Else Accept(Dialog)
+                Dim Answer As Action(Of Form) = If(Answers.Count > 0, Answers.Dequeue(), AddressOf Accept)
+                Dialog.BeginInvoke(Answer, Dialog)
                 Exit Sub
             End If
         Next
@@ -68,12 +94,21 @@ Friend Class Dialogs
         Target.GetType.GetMethod(Handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, New Object() {Target, e})
     End Sub
 
-    ''' <summary>Makes a new working folder, with Bonjour's marker file in it when asked.</summary>
-    Public Shared Function WorkIn(ByVal WithBonjour As Boolean) As String
+    ''' <summary>
+    ''' Makes a new working folder, with Bonjour's marker file in it when asked, and puts the
+    ''' stand-ins of stubs/ first on PATH, with the printers of Announcements on the subnet.
+    ''' </summary>
+    Public Shared Function WorkIn(ByVal WithBonjour As Boolean, Optional ByVal Announcements As String = "") As String
+        Dim Stubs = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs"))
+        If Not Environment.GetEnvironmentVariable("PATH").StartsWith(Stubs) Then
+            Environment.SetEnvironmentVariable("PATH", Stubs & ":" & Environment.GetEnvironmentVariable("PATH"))
+        End If
+        Environment.SetEnvironmentVariable("DNSSD_ANNOUNCEMENTS", If(Announcements = "", "", IO.Path.Combine(Stubs, Announcements)))
         Dim Folder = IO.Path.Combine(IO.Path.GetTempPath, IO.Path.GetRandomFileName)
         IO.Directory.CreateDirectory(Folder)
-        If WithBonjour Then IO.File.WriteAllText(IO.Path.Combine(Folder, "C:\Windows\System32\dns-sd.exe"), "")
         Environment.CurrentDirectory = Folder
+        ' MONO_IOMAP would turn the marker's backslashes into folders, so touch makes it.
+        If WithBonjour Then Process.Start(New ProcessStartInfo("touch", "'C:\Windows\System32\dns-sd.exe'") With {.UseShellExecute = False}).WaitForExit()
         Return Folder
     End Function
 End Class
