@@ -1,9 +1,9 @@
 Public Class ReadDNS_SDFile
     ''' <summary>
-    ''' This dataset is a field, so every call on the same instance adds its rows to the rows of
-    ''' earlier calls, including a second set of browse records.
+    ''' The records of the file being read. Each call starts a new set, so it returns only what
+    ''' that file holds.
     ''' </summary>
-    Dim DNSRecords As New _DNS_SDRecords
+    Dim DNSRecords As _DNS_SDRecords
 
     Public Function Read_DNSSD_File(ByVal FileContents As String) As _DNS_SDRecords
 
@@ -15,6 +15,8 @@ Public Class ReadDNS_SDFile
         Dim SRVRecord As String
         Dim TXTRecord As String
         Dim CurrentPrinterRow As _DNS_SDRecords.PrinterRow
+
+        DNSRecords = New _DNS_SDRecords
 
         ' this is a bit of a hack to populate the default DNS-SD Browse records
 
@@ -174,9 +176,9 @@ Public Class ReadDNS_SDFile
         Weight = Convert.ToInt32(SRVParts(1))
         Port = Convert.ToInt32(SRVParts(2))
 
-        ' The target is whatever follows the first occurrence of the port's digits anywhere in the
-        ' string, e.g. "0 0 631 host.local." gives "host.local.".
-        Target = Trim(WorkString.Substring(WorkString.IndexOf(Convert.ToString(Port)) + Convert.ToString(Port).Length))
+        ' The target is whatever follows the port in the parameters, e.g. "0 0 631 host.local."
+        ' gives "host.local.".
+        Target = Trim(String.Join(" ", SRVParts, 3, SRVParts.Length - 3))
         Target = RemoveAllSpaces(Target)
 
 
@@ -281,10 +283,9 @@ Public Class ReadDNS_SDFile
 
             WorkingChar = InputString.Chars(Idx)
 
-            ' Removes codes below 48 except "-", 58 to 64, and 91 to 96 except "_"; codes from 97
-            ' upwards are kept by this test.
+            ' Removes codes below 48 except "-", 58 to 64, 91 to 96 except "_", and above 122.
             If (Convert.ToInt32(WorkingChar) < 48 And Not Convert.ToInt32(WorkingChar) = 45) Or (Convert.ToInt32(WorkingChar) > 57 And Convert.ToInt32(WorkingChar) < 65) _
-            Or (Convert.ToInt32(WorkingChar) > 90 And Convert.ToInt32(WorkingChar) < 97 And Not Convert.ToInt32(WorkingChar) = 95) Then
+            Or (Convert.ToInt32(WorkingChar) > 90 And Convert.ToInt32(WorkingChar) < 97 And Not Convert.ToInt32(WorkingChar) = 95) Or Convert.ToInt32(WorkingChar) > 122 Then
                 ReturnString = ReturnString.Replace(WorkingChar, "")
             End If
 

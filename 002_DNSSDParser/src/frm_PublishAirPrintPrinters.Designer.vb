@@ -283,12 +283,11 @@ Partial Class frm_PublishAirPrintPrinters
         '
         'btn_PSScripts
         '
-        Me.btn_PSScripts.Enabled = False
         Me.btn_PSScripts.Location = New System.Drawing.Point(512, 19)
         Me.btn_PSScripts.Name = "btn_PSScripts"
         Me.btn_PSScripts.Size = New System.Drawing.Size(500, 23)
         Me.btn_PSScripts.TabIndex = 0
-        Me.btn_PSScripts.Text = "Save Create && Delete PowerShell Scripts (Windows Server 2012) - Available Soon"
+        Me.btn_PSScripts.Text = "Save Create && Delete PowerShell Scripts (Windows Server 2012)"
         Me.btn_PSScripts.UseVisualStyleBackColor = True
         '
         'grp_Output

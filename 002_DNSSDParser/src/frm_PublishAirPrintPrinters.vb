@@ -47,9 +47,10 @@ Public Class frm_PublishAirPrintPrinters
         Next
     End Sub
     Private Function ChangeCRtoPSEscape(ByVal InputString As String) As String
-        ' Quote doubling runs first. Each CR then becomes the four characters `r`n, and LF
-        ' characters are left as they are.
-        ChangeCRtoPSEscape = EscapePSSingleQuoted(InputString).Replace(vbCr, "`r`n")
+        ' Quote doubling runs first. Each CR then closes the single-quoted string, adds "`r`n", a
+        ' line break in PowerShell's double quotes, and opens the next one, so the caller wraps the
+        ' result in ('...'). LF characters are left as they are.
+        ChangeCRtoPSEscape = EscapePSSingleQuoted(InputString).Replace(vbCr, "' + ""`r`n"" + '")
     End Function
     Private Function EscapePSSingleQuoted(ByVal InputString As String) As String
         Dim Output As New System.Text.StringBuilder
@@ -99,14 +100,14 @@ Public Class frm_PublishAirPrintPrinters
             If printerrow.Include = True Then
                 For Each PTRRecord As _DNS_SDRecords.PTRRecordsRow In printerrow.GetPTRRecordsRows
                     PSAddStringBuilder.AppendLine("Add-DnsServerResourceRecordPtr -ZoneName " & txt_ZoneFile.Text & " -Name '" & EscapePSSingleQuoted(PTRRecord.RecordName & DomainToPublish) & "' -PTRDomainName '" & EscapePSSingleQuoted(RepName(PTRRecord.Host & ".", printerrow.PrinterName) & txt_DNSLocation.Text) & "'")
-                    PSRemoveStringBuilder.AppendLine("Remove-DnsServerResourceRecord -ZoneName " & txt_ZoneFile.Text & " -Name '" & EscapePSSingleQuoted(PTRRecord.RecordName) & "' -RRType PTR -Force")
+                    PSRemoveStringBuilder.AppendLine("Remove-DnsServerResourceRecord -ZoneName " & txt_ZoneFile.Text & " -Name '" & EscapePSSingleQuoted(PTRRecord.RecordName & DomainToPublish) & "' -RRType PTR -Force")
                 Next
                 For Each SRVRecord As _DNS_SDRecords.SRVRecordRow In printerrow.GetSRVRecordRows
                     PSAddStringBuilder.AppendLine("Add-DnsServerResourceRecord -ZoneName " & txt_ZoneFile.Text & " -Name '" & EscapePSSingleQuoted(RepName(SRVRecord.RecordName, printerrow.PrinterName) & DomainToPublish) & "' -Srv -Priority " & SRVRecord.Priority & " -Weight " & SRVRecord.Weight & " -Port " & SRVRecord.Port & " -DomainName '" & EscapePSSingleQuoted(SRVRecord.Host) & "'")
-                    PSRemoveStringBuilder.AppendLine("Remove-DnsServerResourceRecord -ZoneName " & txt_ZoneFile.Text & " -Name '" & EscapePSSingleQuoted(RepName(SRVRecord.RecordName, printerrow.PrinterName) & "") & "' -RRType SRV -Force")
+                    PSRemoveStringBuilder.AppendLine("Remove-DnsServerResourceRecord -ZoneName " & txt_ZoneFile.Text & " -Name '" & EscapePSSingleQuoted(RepName(SRVRecord.RecordName, printerrow.PrinterName) & DomainToPublish) & "' -RRType SRV -Force")
                 Next
                 For Each TXTRecord As _DNS_SDRecords.TXTRecordsRow In printerrow.GetTXTRecordsRows()
-                    PSAddStringBuilder.AppendLine("Add-DnsServerResourceRecord -ZoneName " & txt_ZoneFile.Text & " -Name '" & EscapePSSingleQuoted(RepName(TXTRecord.RecordName, printerrow.PrinterName) & DomainToPublish) & "' -Txt -DescriptiveText '" & ChangeCRtoPSEscape(TXTRecord.TXTData) & "'")
+                    PSAddStringBuilder.AppendLine("Add-DnsServerResourceRecord -ZoneName " & txt_ZoneFile.Text & " -Name '" & EscapePSSingleQuoted(RepName(TXTRecord.RecordName, printerrow.PrinterName) & DomainToPublish) & "' -Txt -DescriptiveText ('" & ChangeCRtoPSEscape(TXTRecord.TXTData) & "')")
                     PSRemoveStringBuilder.AppendLine("Remove-DnsServerResourceRecord -ZoneName " & txt_ZoneFile.Text & " -Name '" & EscapePSSingleQuoted(RepName(TXTRecord.RecordName, printerrow.PrinterName) & DomainToPublish) & "' -RRType TXT -Force")
                 Next
             End If
@@ -255,7 +256,7 @@ Public Class frm_PublishAirPrintPrinters
     Private Sub btn_UpdateDNSLocation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_UpdateDNSLocation.Click
         ' The preview grid is unbound before OutputRecords is cleared and refilled, then rebound
         ' to the current printer's rows.
-        dgv_ResourceRecords.DataSource = ""
+        dgv_ResourceRecords.DataSource = Nothing
         GenerateOutputRecords()
         dgv_Printers.AutoGenerateColumns = False
         dgv_Printers.DataSource = DNSRecords.Printer
@@ -270,7 +271,7 @@ Public Class frm_PublishAirPrintPrinters
     ''' previewed output records follow every change.
     ''' </summary>
     Private Sub UpdateRecordsWithEdits(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgv_Printers.CellEndEdit, txt_TXTRecord.Validated, txt_SRVHost.Validated
-        dgv_ResourceRecords.DataSource = ""
+        dgv_ResourceRecords.DataSource = Nothing
         GenerateOutputRecords()
         Dim CurrentPrinter As _DNS_SDRecords.PrinterRow = dgv_Printers.SelectedRows(0).DataBoundItem.Row
         dgv_ResourceRecords.DataSource = CurrentPrinter.GetOutputRecordsRows
