@@ -57,6 +57,8 @@ Friend Class Dialogs
     End Function
 
     Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs)
+        ' A dialog that is shown again is the same form, so a closed one may be answered again.
+        Answered.RemoveWhere(Function(f) Not f.Modal)
         For Each Dialog As Form In Application.OpenForms.Cast(Of Form).ToList
             If Dialog.Modal AndAlso Answered.Add(Dialog) Then
                 Dim Message = Dialog.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
@@ -88,11 +90,6 @@ Friend Class Dialogs
                    Accept(Dialog)
                End Sub
     End Function
-
-    ''' <summary>Calls a form's private handler as its control's event would.</summary>
-    Public Shared Sub Raise(ByVal Target As Form, ByVal Handler As String, ByVal e As EventArgs)
-        Target.GetType.GetMethod(Handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, New Object() {Target, e})
-    End Sub
 
     ''' <summary>
     ''' Makes a new working folder, with Bonjour's marker file in it when asked, and puts the
