@@ -18,10 +18,9 @@ Public Class ParserTests
     <Fact>
     Public Sub GetRecordsImportsThePrintersThatDnsSdReportsOrSaysNoData()
         Dialogs.WorkIn(WithBonjour:=True, Announcements:="printers.txt")
-        Dim Run As New Dialogs
         Dim Names As String() = Nothing
-        Run.Start(Of frm_PublishAirPrintPrinters)(New DNS_SD_Parser.My.MyApplication,
-            Sub(w)
+        Dim Run = StartParser(
+            Sub(Answering, w)
                 w.btn_GetDNSSDRecords.PerformClick()
                 Assert.True(w.grp_DNSServer.Enabled)
                 Names = Records(w).Printer.Select(Function(p) p.PrinterName).ToArray
@@ -36,15 +35,14 @@ Public Class ParserTests
     <Fact>
     Public Sub OpenReadsTheExportFileAndASecondImportReplacesTheFirst()
         Dialogs.WorkIn(WithBonjour:=True)
-        Dim Run As New Dialogs
         Dim Imported As _DNS_SDRecords = Nothing
-        Run.Start(Of frm_PublishAirPrintPrinters)(New DNS_SD_Parser.My.MyApplication,
-            Sub(w)
-                Run.Answers.Enqueue(AddressOf Dialogs.Cancel)
+        Dim Run = StartParser(
+            Sub(Answering, w)
+                Answering.Answers.Enqueue(AddressOf Dialogs.Cancel)
                 w.btn_OpenDNSSDExport.PerformClick()
                 Assert.False(w.grp_DNSServer.Enabled)
                 For i = 1 To 2
-                    Run.Answers.Enqueue(Dialogs.ChooseFile(Export))
+                    Answering.Answers.Enqueue(Dialogs.ChooseFile(Export))
                     w.btn_OpenDNSSDExport.PerformClick()
                 Next
                 Assert.True(w.grp_DNSServer.Enabled)
@@ -64,10 +62,9 @@ Public Class ParserTests
     <Fact>
     Public Sub UpdateRecordsShowsTheSelectedPrintersRecordsUnderTheLocation()
         Dialogs.WorkIn(WithBonjour:=True)
-        Dim Run As New Dialogs
-        Run.Start(Of frm_PublishAirPrintPrinters)(New DNS_SD_Parser.My.MyApplication,
-            Sub(w)
-                OpenAndUpdate(Run, w)
+        StartParser(
+            Sub(Answering, w)
+                OpenAndUpdate(Answering, w)
                 Assert.Equal({"DNS-SD Browse Records", "Office_Laser_2", "Lab_Colour"}, w.dgv_Printers.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Value))
                 Assert.Equal({"lb", "b", "db", "dr", "r"}.Select(Function(n) n & "._dns-sd._udp.sub.airprint.internal PTR sub.airprint.internal"), Shown(w))
                 Assert.True(w.grp_RecordPreview.Enabled)
@@ -78,10 +75,9 @@ Public Class ParserTests
     <Fact>
     Public Sub SelectingAPrinterShowsItsRecordsAndBindsItsSrvHostAndTxtData()
         Dialogs.WorkIn(WithBonjour:=True)
-        Dim Run As New Dialogs
-        Run.Start(Of frm_PublishAirPrintPrinters)(New DNS_SD_Parser.My.MyApplication,
-            Sub(w)
-                OpenAndUpdate(Run, w)
+        StartParser(
+            Sub(Answering, w)
+                OpenAndUpdate(Answering, w)
                 w.dgv_Printers.CurrentCell = w.dgv_Printers.Rows(1).Cells(1)
                 Assert.Equal({"_ipp._tcp.sub.airprint.internal PTR Office_Laser_2._ipp._tcp.sub.airprint.internal",
                               "_universal._sub._ipp._tcp.sub.airprint.internal PTR Office_Laser_2._ipp._tcp.sub.airprint.internal",
@@ -101,10 +97,9 @@ Public Class ParserTests
     <Fact>
     Public Sub EditingTheSrvHostOrTheTxtDataRegeneratesThePrintersRecords()
         Dialogs.WorkIn(WithBonjour:=True)
-        Dim Run As New Dialogs
-        Run.Start(Of frm_PublishAirPrintPrinters)(New DNS_SD_Parser.My.MyApplication,
-            Sub(w)
-                OpenAndUpdate(Run, w)
+        StartParser(
+            Sub(Answering, w)
+                OpenAndUpdate(Answering, w)
                 w.dgv_Printers.CurrentCell = w.dgv_Printers.Rows(2).Cells(1)
                 w.txt_SRVHost.Text = "printserver.airprint.internal."
                 w.txt_TXTRecord.Text = "txtvers=1" & vbLf & "ty=Edited"
@@ -117,10 +112,9 @@ Public Class ParserTests
     <Fact>
     Public Sub DnscmdScriptsHoldTheIncludedPrintersRecordsBatchEscapedUnderANewNameEachTime()
         Dim Folder = Dialogs.WorkIn(WithBonjour:=True)
-        Dim Run As New Dialogs
-        Run.Start(Of frm_PublishAirPrintPrinters)(New DNS_SD_Parser.My.MyApplication,
-            Sub(w)
-                OpenAndUpdate(Run, w)
+        Dim Run = StartParser(
+            Sub(Answering, w)
+                OpenAndUpdate(Answering, w)
                 Untick(w, 2)
                 w.dgv_Printers.CurrentCell = w.dgv_Printers.Rows(1).Cells(1)
                 w.txt_TXTRecord.Text = "txtvers=1" & vbLf & "note=""A&B"" 100%"
@@ -146,10 +140,9 @@ Public Class ParserTests
     <Fact>
     Public Sub PowerShellScriptsRemoveTheRecordsTheyAddWithQuotesDoubledAndTxtLinesAsLineBreaks()
         Dim Folder = Dialogs.WorkIn(WithBonjour:=True)
-        Dim Run As New Dialogs
-        Run.Start(Of frm_PublishAirPrintPrinters)(New DNS_SD_Parser.My.MyApplication,
-            Sub(w)
-                OpenAndUpdate(Run, w)
+        StartParser(
+            Sub(Answering, w)
+                OpenAndUpdate(Answering, w)
                 w.SaveScriptsFolder.SelectedPath = Folder
                 w.btn_PSScripts.PerformClick()
             End Sub)
@@ -168,10 +161,9 @@ Public Class ParserTests
         Dialogs.WorkIn(WithBonjour:=True)
         Dim HelpFile = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Help.rtf")
         Dim Texts As New List(Of String)
-        Dim Run As New Dialogs
         Try
-            Run.Start(Of frm_PublishAirPrintPrinters)(New DNS_SD_Parser.My.MyApplication,
-                Sub(w)
+            StartParser(
+                Sub(Answering, w)
                     For Each Present In {True, False}
                         If Not Present Then IO.File.Move(HelpFile, HelpFile & ".away")
                         w.btn_MoreHelp.PerformClick()
@@ -199,6 +191,13 @@ Public Class ParserTests
         Assert.Equal("labhost.local.", Printer.GetSRVRecordRows.Single.Host)
         Assert.Equal("txtvers=1" & vbCr & "ty=Room 631", Printer.GetTXTRecordsRows.Single.TXTData)
     End Sub
+
+    ''' <summary>Starts the parser as its own start does and hands its window to Use.</summary>
+    Private Shared Function StartParser(ByVal Use As Action(Of Dialogs, frm_PublishAirPrintPrinters)) As Dialogs
+        Dim Run As New Dialogs
+        Run.Start(Of frm_PublishAirPrintPrinters)(New DNS_SD_Parser.My.MyApplication, Sub(w) Use(Run, w))
+        Return Run
+    End Function
 
     Private Shared ReadOnly Export As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../data/TwoPrinters.txt"))
 
