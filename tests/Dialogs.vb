@@ -3,34 +3,22 @@ Imports System.Reflection
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Runs what a user does in a window and answers the message boxes and dialogs that it opens,
-''' each with the next answer in Answers or else with its accept button, from a timer that ticks
-''' in their modal loops on the test's own thread. An answer, like WhenDone, runs after the tick,
-''' since a timer does not tick again inside its own Tick. WhenDone runs once when every answer
-''' has been used and no dialog is open. Seen holds each dialog's caption and message.
+''' Starts a program, runs what a user does in its window and answers the message boxes and
+''' dialogs that it opens, each with the next answer in Answers or else with its accept button,
+''' from a timer that ticks in their modal loops on the test's own thread. An answer, like
+''' WhenDone, runs after the tick, since a timer does not tick again inside its own Tick. WhenDone
+''' runs once when every answer has been used and no dialog is open. Seen holds each dialog's
+''' caption and message.
 ''' </summary>
 Friend Class Dialogs
     Public ReadOnly Seen As New List(Of String)
     Public ReadOnly Answers As Queue(Of Action(Of Form))
-    Public WhenDone As Action
+    Private WhenDone As Action
     Private ReadOnly Answered As New HashSet(Of Form)
 
     Public Sub New(ByVal ParamArray Answers() As Action(Of Form))
         Me.Answers = New Queue(Of Action(Of Form))(Answers)
     End Sub
-
-    Public Function Run(ByVal UserAction As Action) As List(Of String)
-        Dim Ticker As New Timer With {.Interval = 100}
-        AddHandler Ticker.Tick, AddressOf Tick
-        Ticker.Start()
-        Try
-            UserAction()
-            Application.DoEvents()
-        Finally
-            Ticker.Dispose()
-        End Try
-        Return Seen
-    End Function
 
     ''' <summary>
     ''' Starts a program as its own start does; once its window is up and the answers are used,
@@ -51,7 +39,15 @@ Friend Class Dialogs
                                               If Not Window.IsDisposed Then Window.Close()
                                           End Sub)
                    End Sub
-        Run(Sub() App.Run(New String() {}))
+        Dim Ticker As New Timer With {.Interval = 100}
+        AddHandler Ticker.Tick, AddressOf Tick
+        Ticker.Start()
+        Try
+            App.Run(New String() {})
+            Application.DoEvents()
+        Finally
+            Ticker.Dispose()
+        End Try
         If Failure IsNot Nothing Then Throw New Exception("In the window: " & Failure.Message, Failure)
         Return Window
     End Function
