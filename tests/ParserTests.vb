@@ -100,12 +100,17 @@ Public Class ParserTests
         StartParser(
             Sub(Answering, w)
                 OpenAndUpdate(Answering, w)
+                w.dgv_Printers.CurrentCell = w.dgv_Printers.Rows(1).Cells(1)
                 w.dgv_Printers.CurrentCell = w.dgv_Printers.Rows(2).Cells(1)
                 w.txt_SRVHost.Text = "printserver.airprint.internal."
                 w.txt_TXTRecord.Text = "txtvers=1" & vbLf & "ty=Edited"
                 w.ValidateChildren()
                 Assert.Equal("Lab_Colour._ipp._tcp.sub.airprint.internal SRV 0 0 631 printserver.airprint.internal.", Shown(w)(2))
                 Assert.Equal("Lab_Colour._ipp._tcp.sub.airprint.internal TXT txtvers=1" & vbLf & "ty=Edited", Shown(w)(3))
+                ' A printer selected before the edited one keeps its own host and TXT data.
+                Dim Office = Records(w).Printer(1)
+                Assert.Equal("officehost.local.", Office.GetSRVRecordRows.Single.Host)
+                Assert.Equal("txtvers=1" & vbCr & "note=Bob's & Ann's 100%" & vbCr & "rp=printers/office", Office.GetTXTRecordsRows.Single.TXTData)
             End Sub)
     End Sub
 

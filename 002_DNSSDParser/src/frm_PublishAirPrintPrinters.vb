@@ -277,6 +277,11 @@ Public Class frm_PublishAirPrintPrinters
         dgv_ResourceRecords.DataSource = CurrentPrinter.GetOutputRecordsRows
     End Sub
     Private Sub dgv_Printers_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgv_Printers.SelectionChanged
+        ' Mono's DataBindings.Clear leaves a binding hooked to its box's Validating event, where it
+        ' would write the box into its old printer's record; Never stops that (.NET detaches it anyway).
+        For Each OldBinding As Binding In txt_TXTRecord.DataBindings.Cast(Of Binding).Concat(txt_SRVHost.DataBindings.Cast(Of Binding))
+            OldBinding.DataSourceUpdateMode = DataSourceUpdateMode.Never
+        Next
         txt_TXTRecord.DataBindings.Clear()
         txt_SRVHost.DataBindings.Clear()
         txt_TXTRecord.Enabled = False
