@@ -16,7 +16,8 @@ Public Class CaptureTests
 
     <Fact>
     Public Sub CaptureSavesWhatDnsSdPrintedOverAnExistingFileAndExits()
-        Dim Saved = IO.Path.Combine(Dialogs.WorkIn(WithBonjour:=True, Announcements:="printers.txt"), "DNSSDOutput.txt")
+        ' More printers than a pipe holds, so dns-sd prints them all only while it is being read.
+        Dim Saved = IO.Path.Combine(Dialogs.WorkIn(WithBonjour:=True, Announcements:="printers.txt", MorePrinters:=300), "DNSSDOutput.txt")
         IO.File.WriteAllText(Saved, New String("x"c, 5000))
         Dim Run As New Dialogs
         Dim Window = Run.Start(Of frm_CaptureDNSSDData)(New DNS_SD_Capture.My.MyApplication,
@@ -28,6 +29,7 @@ Public Class CaptureTests
         Dim Text = IO.File.ReadAllText(Saved)
         Assert.Contains(vbLf & "_ipp._tcp                                       PTR     Office\032Laser\0322._ipp._tcp", Text)
         Assert.Contains("Lab\032Colour\032(Room\0324)._ipp._tcp          SRV     0 0 631 labhost.local.", Text)
+        Assert.Matches("\nPrinter\\032300\._ipp\._tcp +TXT +""txtvers=1"" ""pdl=application/pdf,image/urf""\n$", Text)
         Assert.DoesNotContain("xxxxx", Text)
         Assert.Equal("Data Exported: The records have been collected and save to " & Saved & ".", Run.Seen.Last)
         Assert.True(Window.IsDisposed)

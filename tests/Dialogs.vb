@@ -89,9 +89,10 @@ Friend Class Dialogs
 
     ''' <summary>
     ''' Makes a new working folder, with Bonjour's marker file in it when asked, and puts the
-    ''' stand-ins of stubs/ first on PATH, with the printers of Announcements on the subnet.
+    ''' stand-ins of stubs/ first on PATH, with the printers of Announcements on the subnet and
+    ''' after them as many more as MorePrinters, named "Printer 1" and on.
     ''' </summary>
-    Public Shared Function WorkIn(ByVal WithBonjour As Boolean, Optional ByVal Announcements As String = "") As String
+    Public Shared Function WorkIn(ByVal WithBonjour As Boolean, Optional ByVal Announcements As String = "", Optional ByVal MorePrinters As Integer = 0) As String
         Dim Stubs = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs"))
         If Not Environment.GetEnvironmentVariable("PATH").StartsWith(Stubs) Then
             Environment.SetEnvironmentVariable("PATH", Stubs & ":" & Environment.GetEnvironmentVariable("PATH"))
@@ -100,6 +101,11 @@ Friend Class Dialogs
         Dim Folder = IO.Path.Combine(IO.Path.GetTempPath, IO.Path.GetRandomFileName)
         IO.Directory.CreateDirectory(Folder)
         Environment.CurrentDirectory = Folder
+        If MorePrinters > 0 Then
+            IO.File.WriteAllLines("subnet.tsv", IO.File.ReadAllLines(Environment.GetEnvironmentVariable("DNSSD_ANNOUNCEMENTS")).Concat(
+                Enumerable.Range(1, MorePrinters).Select(Function(i) String.Join(vbTab, "Printer " & i, "host" & i & ".local.", "631", "txtvers=1", "pdl=application/pdf,image/urf"))))
+            Environment.SetEnvironmentVariable("DNSSD_ANNOUNCEMENTS", IO.Path.Combine(Folder, "subnet.tsv"))
+        End If
         ' MONO_IOMAP would turn the marker's backslashes into folders, so touch makes it.
         If WithBonjour Then Process.Start(New ProcessStartInfo("touch", "'C:\Windows\System32\dns-sd.exe'") With {.UseShellExecute = False}).WaitForExit()
         Return Folder

@@ -17,7 +17,7 @@ Public Class ParserTests
 
     <Fact>
     Public Sub GetRecordsImportsThePrintersThatDnsSdReportsOrSaysNoData()
-        Dialogs.WorkIn(WithBonjour:=True, Announcements:="printers.txt")
+        Dialogs.WorkIn(WithBonjour:=True, Announcements:="printers.txt", MorePrinters:=300)
         Dim Names As String() = Nothing
         Dim Run = StartParser(
             Sub(Answering, w)
@@ -27,7 +27,7 @@ Public Class ParserTests
                 Environment.SetEnvironmentVariable("DNSSD_ANNOUNCEMENTS", "")
                 w.btn_GetDNSSDRecords.PerformClick()
             End Sub)
-        Assert.Equal({"DNS-SD Browse Records", "Office_Laser_2", "Lab_Colour_Room_4"}, Names)
+        Assert.Equal({"DNS-SD Browse Records", "Office_Laser_2", "Lab_Colour_Room_4"}.Concat(Enumerable.Range(1, 300).Select(Function(i) "Printer_" & i)), Names)
         Assert.StartsWith("Imported: The records have been collected and imported.", Run.Seen(0))
         Assert.StartsWith("No Data: There was no data found", Run.Seen(1))
     End Sub

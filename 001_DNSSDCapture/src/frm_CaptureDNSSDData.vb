@@ -77,15 +77,18 @@ Public Class frm_CaptureDNSSDData
 
         'Start the process
         myProcess.Start()
+        ' Read while dns-sd runs, or it stops writing once the pipe is full and the rest is lost.
+        Dim ReadOutput As Task(Of String) = myProcess.StandardOutput().ReadToEndAsync
 
         'Sleep for the scan time
         Sleep(ScanTime)
 
         'Stop the process
-        myProcess.CloseMainWindow()
+        ' dns-sd has no window to close, so it is ended outright.
+        If Not myProcess.HasExited Then myProcess.Kill()
 
         'Get the data
-        Dim output As String = myProcess.StandardOutput().ReadToEnd
+        Dim output As String = ReadOutput.Result
         Return output
 
     End Function

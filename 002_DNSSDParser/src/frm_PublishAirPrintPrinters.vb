@@ -3,7 +3,8 @@ Public Class frm_PublishAirPrintPrinters
     Dim DNSRecords As _DNS_SDRecords
     ''' <summary>
     ''' Blocks the UI thread for ScanTime milliseconds (default 10000, so 10 seconds) while dns-sd
-    ''' collects announcements. ReadToEnd returns only when dns-sd closes its standard output.
+    ''' collects announcements, reading them as they come, then ends dns-sd, which has no window to
+    ''' close; the reading returns once dns-sd has closed its standard output.
     ''' </summary>
     Private Function GetDNSSDRecords(Optional ByVal ScanTime As Integer = 10000) As String
         Dim RunBrowse As New Process
@@ -13,9 +14,10 @@ Public Class frm_PublishAirPrintPrinters
         RunBrowse.StartInfo.UseShellExecute = False
         RunBrowse.StartInfo.RedirectStandardOutput = True
         RunBrowse.Start()
+        Dim ReadOutput As Task(Of String) = RunBrowse.StandardOutput.ReadToEndAsync
         System.Threading.Thread.Sleep(ScanTime)
-        RunBrowse.CloseMainWindow()
-        Dim Output As String = RunBrowse.StandardOutput.ReadToEnd
+        If Not RunBrowse.HasExited Then RunBrowse.Kill()
+        Dim Output As String = ReadOutput.Result
         Return Output
     End Function
     ''' <summary>
