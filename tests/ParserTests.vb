@@ -186,15 +186,22 @@ Public Class ParserTests
     End Sub
 
     <Fact>
-    Public Sub ReadingTakesTheSrvTargetAfterThePortAndKeepsOnlyDnsCharactersInTheName()
-        Dim Printer = New ReadDNS_SDFile().Read_DNSSD_File(
+    Public Sub ReadingTakesTheSrvTargetAfterThePortDecodesEveryEscapeAndKeepsOnlyDnsCharactersInTheName()
+        Dim Printers = New ReadDNS_SDFile().Read_DNSSD_File(
             "Browsing for _ipp._tcp" & vbLf &
             "_ipp._tcp PTR Room\032631\032{Lab}._ipp._tcp" & vbLf &
             "Room\032631\032{Lab}._ipp._tcp SRV 0 0 631 labhost.local. ; Replace with unicast FQDN of target host" & vbLf &
-            "Room\032631\032{Lab}._ipp._tcp TXT ""txtvers=1"" ""ty=Room\032631""" & vbLf).Printer(1)
-        Assert.Equal("Room_631_Lab", Printer.PrinterName)
-        Assert.Equal("labhost.local.", Printer.GetSRVRecordRows.Single.Host)
-        Assert.Equal("txtvers=1" & vbCr & "ty=Room 631", Printer.GetTXTRecordsRows.Single.TXTData)
+            "Room\032631\032{Lab}._ipp._tcp TXT ""txtvers=1"" ""ty=Room\032631""" & vbLf &
+            "_ipp._tcp PTR Lab\0322\.0._ipp._tcp" & vbLf &
+            "Lab\0322\.0._ipp._tcp SRV 0 0 631 printserver.airprint.internal." & vbLf &
+            "Lab\0322\.0._ipp._tcp TXT ""txtvers=1"" ""note=\""A\"" C:\\""" & vbLf).Printer
+        Assert.Equal("Room_631_Lab", Printers(1).PrinterName)
+        Assert.Equal("labhost.local.", Printers(1).GetSRVRecordRows.Single.Host)
+        Assert.Equal("txtvers=1" & vbCr & "ty=Room 631", Printers(1).GetTXTRecordsRows.Single.TXTData)
+        ' A unicast target host, and an escaped dot, quote and backslash.
+        Assert.Equal("Lab_20", Printers(2).PrinterName)
+        Assert.Equal("printserver.airprint.internal.", Printers(2).GetSRVRecordRows.Single.Host)
+        Assert.Equal("txtvers=1" & vbCr & "note=""A"" C:\", Printers(2).GetTXTRecordsRows.Single.TXTData)
     End Sub
 
     ''' <summary>Starts the parser as its own start does and hands its window to Use.</summary>

@@ -30,8 +30,8 @@ Public Class ReadDNS_SDFile
 
         ' Each chunk after the first starts just after a line-leading "_ipp._tcp" and runs to the
         ' next one, so a printer's SRV and TXT lines must follow its PTR line before the next such
-        ' line.
-        sep = InputString.Split(New String() {ControlChars.Lf & "_ipp._tcp"}, StringSplitOptions.None)
+        ' line. The line feed put in front makes a PTR line at the very start line-leading too.
+        sep = (ControlChars.Lf & InputString).Split(New String() {ControlChars.Lf & "_ipp._tcp"}, StringSplitOptions.None)
 
         ' Extract PTR Records
         For Each line As String In sep
@@ -68,15 +68,15 @@ Public Class ReadDNS_SDFile
 
             line = line.Substring(line.IndexOf("._ipp._tcp") + 10)
 
-            ' The +10 used above is the length of "._ipp._tcp" and +7 is the length of ".local.",
-            ' so the SRV part ends at the first ".local." and everything after it becomes the TXT
-            ' part.
-            SRVRecord = line.Substring(0, line.IndexOf(".local.") + 7)
+            ' The +10 used above is the length of "._ipp._tcp". The SRV part ends where the TXT line
+            ' starts with the same name as the SRV line, whatever the target host, and everything
+            ' from there on becomes the TXT part.
+            SRVRecord = line.Substring(0, line.IndexOf(line.Substring(0, line.IndexOf("._ipp._tcp") + 10).Trim, line.IndexOf("._ipp._tcp") + 10))
             ExtractSRVRecord(SRVRecord, CurrentPrinterRow)
 
             ' Extract the TXT Record
 
-            line = line.Substring(line.IndexOf(".local.") + 7)
+            line = line.Substring(SRVRecord.Length)
 
             ' Line breaks were stripped earlier, so this is one line holding all TXT strings.
             TXTRecord = line
@@ -296,8 +296,8 @@ Public Class ReadDNS_SDFile
     End Function
 
     ''' <summary>
-    ''' Each backslash must be followed by three decimal digits, e.g. "\032" becomes a space; fewer
-    ''' characters or non-digits throw.
+    ''' A backslash and three decimal digits stand for that character, e.g. "\032" becomes a space;
+    ''' a backslash before any other character stands for that character, e.g. "\." or "\\".
     ''' </summary>
     Private Function ReplaceEscapedCharacters(ByRef InputString As String)
 
@@ -306,10 +306,9 @@ Public Class ReadDNS_SDFile
 
         WorkString = InputString
 
-        While Not WorkString.IndexOf("\") = -1
-            ' Replace converts every copy of the same escape in one pass.
-            WorkString = WorkString.Replace(WorkString.Substring(WorkString.IndexOf("\"), 4), Chr(Convert.ToInt32(WorkString.Substring(WorkString.IndexOf("\") + 1, 3))))
-        End While
+        ' One pass reads each escape once, so a character that an escape gives is never read as
+        ' the start of another.
+        WorkString = System.Text.RegularExpressions.Regex.Replace(WorkString, "\\(\d{3}|.)", Function(Escape) If(Escape.Groups(1).Length = 3, Chr(Convert.ToInt32(Escape.Groups(1).Value)), Escape.Groups(1).Value))
 
         Return WorkString
 
