@@ -234,6 +234,7 @@ Public Class frm_PublishAirPrintPrinters
             Case MsgBoxResult.Ok
                 Dim FileReader As New System.IO.StreamReader(GetDNSSDOutput.FileName)
                 DNSRecords = DNSSDReader.Read_DNSSD_File(FileReader.ReadToEnd)
+                FileReader.Close()
 
                 GenerateOutputRecords()
                 grp_DNSServer.Enabled = True
