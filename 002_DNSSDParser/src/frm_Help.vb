@@ -2,9 +2,6 @@ Public Class frm_Help
 
     Private Sub frm_Help_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' GoOn is never changed, so the ElseIf below runs whenever Help.rtf exists.
-        Dim GoOn As Boolean = True
-
         'Check if the Help file exists in the Application's Directory
         Dim HelpExists As Boolean = System.IO.File.Exists( _
                                     My.Application.Info.DirectoryPath & "\Help.rtf")
@@ -16,7 +13,7 @@ Public Class frm_Help
             Me.RichTextBox1.Rtf = "{\rtf1\ansi\ansicpg1252\deff0\deflang2057{\fonttbl{\f0\fnil\fcharset0 Calibri;}{\f1\fnil\fcharset2 Symbol;}}" & _
                                   "{\colortbl ;\red0\green0\blue255;}" & _
                                   "{\*\generator Msftedit 5.41.21.2510;}\viewkind4\uc1\pard\sa200\sl276\slmult1\qc\lang9\ul\b\f0\fs28 Ooops! Can't find the Help file!\fs22"
-        ElseIf HelpExists = GoOn Then
+        Else
             Me.RichTextBox1.LoadFile(My.Application.Info.DirectoryPath & "\Help.rtf", RichTextBoxStreamType.RichText)
         End If
 

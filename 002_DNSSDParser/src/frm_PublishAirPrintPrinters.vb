@@ -214,14 +214,13 @@ Public Class frm_PublishAirPrintPrinters
         ChangeCRtoBatchFormat = Output.ToString
     End Function
     Private Sub frm_PublishAirPrintPrinters_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim BrowseAvailable As Boolean = True
         txt_Footer.Text = Chr(169) & " Telvetro Quavilor - 2013    http://www.telvetro-quavilor.example"
         txt_Version.Text = "Version " & My.Application.Info.Version.ToString
         'Check that the Dns-SD Binary is present on this machine
         Dim BrowseBinary As Boolean = IO.File.Exists("C:\Windows\System32\dns-sd.exe")
         If BrowseBinary = False Then
             MsgBox("Bonjour Print Services was not found on this machine. You cannot use the capture without Bonjour Print Services for Windows being installed", MsgBoxStyle.Exclamation, "No Bonjour")
-        ElseIf BrowseBinary = BrowseAvailable Then
+        Else
             btn_GetDNSSDRecords.Enabled = True
         End If
     End Sub
