@@ -87,7 +87,7 @@ Public Class frm_PublishAirPrintPrinters
     End Function
     Private Function CreatePowerShellScripts()
         Dim PSAddStringBuilder As New System.Text.StringBuilder
-        Dim PSAddTextFile As System.IO.StreamWriter
+        Dim PSTextFile As System.IO.StreamWriter
         Dim TextFileSave As MsgBoxResult
         Dim PSRemoveStringBuilder As New System.Text.StringBuilder
         Dim DomainToPublish As String = ""
@@ -118,12 +118,12 @@ Public Class frm_PublishAirPrintPrinters
         Do
             TextFileSave = SaveScriptsFolder.ShowDialog
         Loop Until TextFileSave = MsgBoxResult.Ok
-        PSAddTextFile = New System.IO.StreamWriter(GiveMeAFileName(SaveScriptsFolder.SelectedPath, "\CreateAirprintDNSRecords", ".ps1"), False)
-        PSAddTextFile.Write(PSAddStringBuilder.ToString)
-        PSAddTextFile.Close()
-        PSAddTextFile = New System.IO.StreamWriter(GiveMeAFileName(SaveScriptsFolder.SelectedPath, "\RemoveAirprintDNSRecords", ".ps1"), False)
-        PSAddTextFile.Write(PSRemoveStringBuilder.ToString)
-        PSAddTextFile.Close()
+        PSTextFile = New System.IO.StreamWriter(GiveMeAFileName(SaveScriptsFolder.SelectedPath, "\CreateAirprintDNSRecords", ".ps1"), False)
+        PSTextFile.Write(PSAddStringBuilder.ToString)
+        PSTextFile.Close()
+        PSTextFile = New System.IO.StreamWriter(GiveMeAFileName(SaveScriptsFolder.SelectedPath, "\RemoveAirprintDNSRecords", ".ps1"), False)
+        PSTextFile.Write(PSRemoveStringBuilder.ToString)
+        PSTextFile.Close()
         Return SaveScriptsFolder.SelectedPath.ToString
     End Function
     Private Function GiveMeAFileName(ByVal FolderName As String, ByVal FileName As String, ByVal Extension As String) As String
@@ -154,42 +154,42 @@ Public Class frm_PublishAirPrintPrinters
         Return OutputString
     End Function
     Private Function CreateDNSCMDScripts()
-        Dim PSAddStringBuilder As New System.Text.StringBuilder
-        Dim PSAddTextFile As System.IO.StreamWriter
+        Dim DNSCMDAddStringBuilder As New System.Text.StringBuilder
+        Dim DNSCMDTextFile As System.IO.StreamWriter
         Dim TextFileSave As MsgBoxResult
-        Dim PSRemoveStringBuilder As New System.Text.StringBuilder
+        Dim DNSCMDRemoveStringBuilder As New System.Text.StringBuilder
         Dim DomainToPublish As String = ""
         DomainToPublish = "." & txt_DNSLocation.Text.Replace(txt_ZoneFile.Text, "")
         DomainToPublish = DomainToPublish.Substring(0, DomainToPublish.Length - 1)
         For Each printerrow As _DNS_SDRecords.PrinterRow In DNSRecords.Printer
             If printerrow.Include = True Then
                 For Each PTRRecord As _DNS_SDRecords.PTRRecordsRow In printerrow.GetPTRRecordsRows
-                    PSAddStringBuilder.AppendLine("dnscmd /recordadd " & txt_ZoneFile.Text & " " & EscapeForBatch(PTRRecord.RecordName & DomainToPublish) & " PTR " & EscapeForBatch(RepName(PTRRecord.Host & ".", printerrow.PrinterName) & txt_DNSLocation.Text))
+                    DNSCMDAddStringBuilder.AppendLine("dnscmd /recordadd " & txt_ZoneFile.Text & " " & EscapeForBatch(PTRRecord.RecordName & DomainToPublish) & " PTR " & EscapeForBatch(RepName(PTRRecord.Host & ".", printerrow.PrinterName) & txt_DNSLocation.Text))
                     ' The record data is repeated so dnscmd deletes only the matching record. /f
                     ' skips the confirmation prompt.
-                    PSRemoveStringBuilder.AppendLine("dnscmd /recorddelete " & txt_ZoneFile.Text & " " & EscapeForBatch(PTRRecord.RecordName & DomainToPublish) & " PTR " & EscapeForBatch(RepName(PTRRecord.Host & ".", printerrow.PrinterName) & txt_DNSLocation.Text) & " /f")
+                    DNSCMDRemoveStringBuilder.AppendLine("dnscmd /recorddelete " & txt_ZoneFile.Text & " " & EscapeForBatch(PTRRecord.RecordName & DomainToPublish) & " PTR " & EscapeForBatch(RepName(PTRRecord.Host & ".", printerrow.PrinterName) & txt_DNSLocation.Text) & " /f")
                 Next
                 For Each SRVRecord As _DNS_SDRecords.SRVRecordRow In printerrow.GetSRVRecordRows
-                    PSAddStringBuilder.AppendLine("dnscmd /recordadd " & txt_ZoneFile.Text & " " & EscapeForBatch(RepName(SRVRecord.RecordName, printerrow.PrinterName) & DomainToPublish) & " SRV " & SRVRecord.Priority & " " & SRVRecord.Weight & " " & SRVRecord.Port & " " & EscapeForBatch(SRVRecord.Host))
-                    PSRemoveStringBuilder.AppendLine("dnscmd /recorddelete " & txt_ZoneFile.Text & " " & EscapeForBatch(RepName(SRVRecord.RecordName, printerrow.PrinterName) & DomainToPublish) & " SRV " & SRVRecord.Priority & " " & SRVRecord.Weight & " " & SRVRecord.Port & " " & EscapeForBatch(SRVRecord.Host) & " /f")
+                    DNSCMDAddStringBuilder.AppendLine("dnscmd /recordadd " & txt_ZoneFile.Text & " " & EscapeForBatch(RepName(SRVRecord.RecordName, printerrow.PrinterName) & DomainToPublish) & " SRV " & SRVRecord.Priority & " " & SRVRecord.Weight & " " & SRVRecord.Port & " " & EscapeForBatch(SRVRecord.Host))
+                    DNSCMDRemoveStringBuilder.AppendLine("dnscmd /recorddelete " & txt_ZoneFile.Text & " " & EscapeForBatch(RepName(SRVRecord.RecordName, printerrow.PrinterName) & DomainToPublish) & " SRV " & SRVRecord.Priority & " " & SRVRecord.Weight & " " & SRVRecord.Port & " " & EscapeForBatch(SRVRecord.Host) & " /f")
                 Next
                 For Each TXTRecord As _DNS_SDRecords.TXTRecordsRow In printerrow.GetTXTRecordsRows()
                     ' The TXT data is wrapped in double quotes here; ChangeCRtoBatchFormat relies
                     ' on that surrounding pair.
-                    PSAddStringBuilder.AppendLine("dnscmd /recordadd " & txt_ZoneFile.Text & " " & EscapeForBatch(RepName(TXTRecord.RecordName, printerrow.PrinterName) & DomainToPublish) & " TXT """ & ChangeCRtoBatchFormat(TXTRecord.TXTData) & """")
-                    PSRemoveStringBuilder.AppendLine("dnscmd /recorddelete " & txt_ZoneFile.Text & " " & EscapeForBatch(RepName(TXTRecord.RecordName, printerrow.PrinterName) & DomainToPublish) & " TXT """ & ChangeCRtoBatchFormat(TXTRecord.TXTData) & """ /f")
+                    DNSCMDAddStringBuilder.AppendLine("dnscmd /recordadd " & txt_ZoneFile.Text & " " & EscapeForBatch(RepName(TXTRecord.RecordName, printerrow.PrinterName) & DomainToPublish) & " TXT """ & ChangeCRtoBatchFormat(TXTRecord.TXTData) & """")
+                    DNSCMDRemoveStringBuilder.AppendLine("dnscmd /recorddelete " & txt_ZoneFile.Text & " " & EscapeForBatch(RepName(TXTRecord.RecordName, printerrow.PrinterName) & DomainToPublish) & " TXT """ & ChangeCRtoBatchFormat(TXTRecord.TXTData) & """ /f")
                 Next
             End If
         Next
         Do
             TextFileSave = SaveScriptsFolder.ShowDialog
         Loop Until TextFileSave = MsgBoxResult.Ok
-        PSAddTextFile = New System.IO.StreamWriter(GiveMeAFileName(SaveScriptsFolder.SelectedPath, "\CreateAirprintDNSRecords", ".cmd"), False)
-        PSAddTextFile.Write(PSAddStringBuilder.ToString)
-        PSAddTextFile.Close()
-        PSAddTextFile = New System.IO.StreamWriter(GiveMeAFileName(SaveScriptsFolder.SelectedPath, "\RemoveAirprintDNSRecords", ".cmd"), False)
-        PSAddTextFile.Write(PSRemoveStringBuilder.ToString)
-        PSAddTextFile.Close()
+        DNSCMDTextFile = New System.IO.StreamWriter(GiveMeAFileName(SaveScriptsFolder.SelectedPath, "\CreateAirprintDNSRecords", ".cmd"), False)
+        DNSCMDTextFile.Write(DNSCMDAddStringBuilder.ToString)
+        DNSCMDTextFile.Close()
+        DNSCMDTextFile = New System.IO.StreamWriter(GiveMeAFileName(SaveScriptsFolder.SelectedPath, "\RemoveAirprintDNSRecords", ".cmd"), False)
+        DNSCMDTextFile.Write(DNSCMDRemoveStringBuilder.ToString)
+        DNSCMDTextFile.Close()
         Return SaveScriptsFolder.SelectedPath.ToString
     End Function
     Private Function ChangeCRtoBatchFormat(ByVal InputString As String) As String
