@@ -7,9 +7,7 @@ Public Class ReadDNS_SDFile
 
     Public Function Read_DNSSD_File(ByVal FileContents As String) As _DNS_SDRecords
 
-        Dim InputString As String = FileContents
         Dim sep() As String
-        Dim PrinterData() As String
         Dim NewReturn As New List(Of String)
         Dim PTRRecord As String
         Dim SRVRecord As String
@@ -31,7 +29,7 @@ Public Class ReadDNS_SDFile
         ' Each chunk after the first starts just after a line-leading "_ipp._tcp" and runs to the
         ' next one, so a printer's SRV and TXT lines must follow its PTR line before the next such
         ' line. The line feed put in front makes a PTR line at the very start line-leading too.
-        sep = (ControlChars.Lf & InputString).Split(New String() {ControlChars.Lf & "_ipp._tcp"}, StringSplitOptions.None)
+        sep = (ControlChars.Lf & FileContents).Split(New String() {ControlChars.Lf & "_ipp._tcp"}, StringSplitOptions.None)
 
         ' Extract PTR Records
         For Each line As String In sep

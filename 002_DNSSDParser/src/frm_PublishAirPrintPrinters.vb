@@ -124,7 +124,7 @@ Public Class frm_PublishAirPrintPrinters
         PSTextFile = New System.IO.StreamWriter(GiveMeAFileName(SaveScriptsFolder.SelectedPath, "\RemoveAirprintDNSRecords", ".ps1"), False)
         PSTextFile.Write(PSRemoveStringBuilder.ToString)
         PSTextFile.Close()
-        Return SaveScriptsFolder.SelectedPath.ToString
+        Return SaveScriptsFolder.SelectedPath
     End Function
     Private Function GiveMeAFileName(ByVal FolderName As String, ByVal FileName As String, ByVal Extension As String) As String
         ' Builds Folder\Name_yyyyMMdd. If that file exists, tries -01, -02 and so on until a name
@@ -190,7 +190,7 @@ Public Class frm_PublishAirPrintPrinters
         DNSCMDTextFile = New System.IO.StreamWriter(GiveMeAFileName(SaveScriptsFolder.SelectedPath, "\RemoveAirprintDNSRecords", ".cmd"), False)
         DNSCMDTextFile.Write(DNSCMDRemoveStringBuilder.ToString)
         DNSCMDTextFile.Close()
-        Return SaveScriptsFolder.SelectedPath.ToString
+        Return SaveScriptsFolder.SelectedPath
     End Function
     Private Function ChangeCRtoBatchFormat(ByVal InputString As String) As String
         Dim Output As New System.Text.StringBuilder
