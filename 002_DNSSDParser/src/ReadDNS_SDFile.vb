@@ -7,8 +7,8 @@ Public Class ReadDNS_SDFile
 
     Public Function Read_DNSSD_File(ByVal FileContents As String) As _DNS_SDRecords
 
-        Dim sep() As String
-        Dim NewReturn As New List(Of String)
+        Dim Chunks() As String
+        Dim PrinterChunks As New List(Of String)
         Dim PTRRecord As String
         Dim SRVRecord As String
         Dim TXTRecord As String
@@ -29,17 +29,17 @@ Public Class ReadDNS_SDFile
         ' Each chunk after the first starts just after a line-leading "_ipp._tcp" and runs to the
         ' next one, so a printer's SRV and TXT lines must follow its PTR line before the next such
         ' line. The line feed put in front makes a PTR line at the very start line-leading too.
-        sep = (ControlChars.Lf & FileContents).Split(New String() {ControlChars.Lf & "_ipp._tcp"}, StringSplitOptions.None)
+        Chunks = (ControlChars.Lf & FileContents).Split(New String() {ControlChars.Lf & "_ipp._tcp"}, StringSplitOptions.None)
 
         ' Extract PTR Records
-        For Each line As String In sep
+        For Each line As String In Chunks
             If line.Trim.StartsWith("PTR") Then
                 ' Split consumed the "_ipp._tcp" prefix, so it is put back here.
-                NewReturn.Add("_ipp._tcp " & line)
+                PrinterChunks.Add("_ipp._tcp " & line)
             End If
         Next line
 
-        For Each line As String In NewReturn
+        For Each line As String In PrinterChunks
 
             CurrentPrinterRow = DNSRecords.Printer.AddPrinterRow("NewPrinter", True)
 
