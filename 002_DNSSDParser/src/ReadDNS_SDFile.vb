@@ -69,7 +69,8 @@ Public Class ReadDNS_SDFile
             ' The +10 used above is the length of "._ipp._tcp". The SRV part ends where the TXT line
             ' starts with the same name as the SRV line, whatever the target host, and everything
             ' from there on becomes the TXT part.
-            SRVRecord = line.Substring(0, line.IndexOf(line.Substring(0, line.IndexOf("._ipp._tcp") + 10).Trim, line.IndexOf("._ipp._tcp") + 10))
+            Dim SRVNameEnd As Integer = line.IndexOf("._ipp._tcp") + 10
+            SRVRecord = line.Substring(0, line.IndexOf(line.Substring(0, SRVNameEnd).Trim, SRVNameEnd))
             ExtractSRVRecord(SRVRecord, CurrentPrinterRow)
 
             ' Extract the TXT Record
